@@ -11,6 +11,1436 @@ Partial Public Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.UserName = New System.Windows.Forms.Label
+        Me.PassWord = New System.Windows.Forms.Label
+        Me.UserText = New System.Windows.Forms.TextBox
+        Me.ComboCh = New System.Windows.Forms.ComboBox
+        Me.PassText = New System.Windows.Forms.TextBox
+        Me.IP = New System.Windows.Forms.Label
+        Me.IPText = New System.Windows.Forms.TextBox
+        Me.Port = New System.Windows.Forms.Label
+        Me.PortText = New System.Windows.Forms.TextBox
+        Me.SelectChannel = New System.Windows.Forms.Label
+        Me.Connect = New System.Windows.Forms.Button
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.GetPBTime = New System.Windows.Forms.Button
+        Me.GetLog = New System.Windows.Forms.Button
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        Me.GetConfig = New System.Windows.Forms.Button
+        Me.Audio = New System.Windows.Forms.Button
+        Me.ComboPBT = New System.Windows.Forms.ComboBox
+        Me.DisConnect = New System.Windows.Forms.Button
+        Me.SelectIP = New System.Windows.Forms.Label
+        Me.ComboIP = New System.Windows.Forms.ComboBox
+        Me.PlayBack = New System.Windows.Forms.Button
+        Me.PBStop = New System.Windows.Forms.Button
+        Me.PBPause = New System.Windows.Forms.Button
+        Me.PBFastForawrd = New System.Windows.Forms.Button
+        Me.PBFastRewind = New System.Windows.Forms.Button
+        Me.ComboBW = New System.Windows.Forms.ComboBox
+        Me.BandWidth = New System.Windows.Forms.Label
+        Me.PBStepForward = New System.Windows.Forms.Button
+        Me.PBStepRewind = New System.Windows.Forms.Button
+        Me.GoPreset = New System.Windows.Forms.Button
+        Me.ComboGoPreset = New System.Windows.Forms.ComboBox
+        Me.SetPreset = New System.Windows.Forms.Button
+        Me.ComboSetpreset = New System.Windows.Forms.ComboBox
+        Me.AutoFocus = New System.Windows.Forms.Button
+        Me.FocusNear = New System.Windows.Forms.Button
+        Me.FocusFar = New System.Windows.Forms.Button
+        Me.IRISOpen = New System.Windows.Forms.Button
+        Me.IRISClose = New System.Windows.Forms.Button
+        Me.ZoomIn = New System.Windows.Forms.Button
+        Me.ZoomOut = New System.Windows.Forms.Button
+        Me.PTZUp = New System.Windows.Forms.Button
+        Me.PTZDown = New System.Windows.Forms.Button
+        Me.PTZLeft = New System.Windows.Forms.Button
+        Me.PTZRight = New System.Windows.Forms.Button
+        Me.FPBOpen = New System.Windows.Forms.Button
+        Me.FPBStop = New System.Windows.Forms.Button
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
+        Me.Record = New System.Windows.Forms.Button
+        Me.RecStop = New System.Windows.Forms.Button
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
+        Me.Reboot = New System.Windows.Forms.Button
+        Me.SelectFPB = New System.Windows.Forms.Label
+        Me.ComboFPB = New System.Windows.Forms.ComboBox
+        Me.DLConfig = New System.Windows.Forms.Button
+        Me.GetVStream = New System.Windows.Forms.Button
+        Me.which_kind_of_stream = New System.Windows.Forms.Label
+        Me.CombGStream = New System.Windows.Forms.ComboBox
+        Me.StreamKPBS = New System.Windows.Forms.Label
+        Me.ComboKPBS = New System.Windows.Forms.ComboBox
+        Me.SetVS = New System.Windows.Forms.Button
+        Me.UpFile = New System.Windows.Forms.Button
+        Me.StartArchive = New System.Windows.Forms.Button
+        Me.StopArc = New System.Windows.Forms.Button
+        Me.TrackBar1 = New System.Windows.Forms.TrackBar
+        Me.frame1 = New System.Windows.Forms.Label
+        Me.frame2 = New System.Windows.Forms.Label
+        Me.FPBAudio = New System.Windows.Forms.Button
+        Me.Snap = New System.Windows.Forms.Button
+        Me.UPConfig = New System.Windows.Forms.Button
+        Me.ConfirmUPCFG = New System.Windows.Forms.Button
+        Me.SelPBTime = New System.Windows.Forms.Label
+        Me.PBGB = New System.Windows.Forms.GroupBox
+        Me.PTZGB = New System.Windows.Forms.GroupBox
+        Me.SelGoPreset = New System.Windows.Forms.Label
+        Me.SelSetPreset = New System.Windows.Forms.Label
+        Me.GB = New System.Windows.Forms.GroupBox
+        Me.GBNONSHOW = New System.Windows.Forms.GroupBox
+        Me.GBVStream = New System.Windows.Forms.GroupBox
+        Me.GBFileProcess = New System.Windows.Forms.GroupBox
+        Me.GBRecord = New System.Windows.Forms.GroupBox
+        Me.GBArchive = New System.Windows.Forms.GroupBox
+        Me.GBLive = New System.Windows.Forms.GroupBox
+        Me.ListMsg = New System.Windows.Forms.Button
+        Me.FPBPause = New System.Windows.Forms.Button
+        Me.FPBResume = New System.Windows.Forms.Button
+        Me.FPBForward = New System.Windows.Forms.Button
+        Me.FPBRewind = New System.Windows.Forms.Button
+        Me.FPBForWAdv = New System.Windows.Forms.Button
+        Me.FPBReWAdv = New System.Windows.Forms.Button
+        Me.SelArcTime = New System.Windows.Forms.Label
+        Me.ComboArc = New System.Windows.Forms.ComboBox
+        Me.GetArcTime = New System.Windows.Forms.Button
+        Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
+        Me.DVRTime = New System.Windows.Forms.Label
+        Me.TBVT = New System.Windows.Forms.TextBox
+        Me.VideoTime = New System.Windows.Forms.Label
+        Me.TBDT = New System.Windows.Forms.TextBox
+        Me.ftime1 = New System.Windows.Forms.Label
+        Me.ftime2 = New System.Windows.Forms.Label
+        Me.SetConfig = New System.Windows.Forms.Button
+        Me.SetNS = New System.Windows.Forms.Button
+        Me.Draw = New System.Windows.Forms.Button
+        Me.MState = New System.Windows.Forms.Button
+        Me.AState = New System.Windows.Forms.Button
+        Me.LState = New System.Windows.Forms.Button
+        Me.FPBMState = New System.Windows.Forms.Button
+        Me.FPBAState = New System.Windows.Forms.Button
+        Me.FPBLState = New System.Windows.Forms.Button
+        Me.health = New System.Windows.Forms.Button
+        Me.GetMotion = New System.Windows.Forms.Button
+        Me.TrackBar2 = New System.Windows.Forms.TrackBar
+        Me.FPBThread = New System.Windows.Forms.Button
+        Me.FPBClose = New System.Windows.Forms.Button
+        Me.SW_VERSION = New System.Windows.Forms.Label
+        Me.HW_VERSION = New System.Windows.Forms.Label
+        Me.SW_VERSION_TEXT = New System.Windows.Forms.TextBox
+        Me.HW_VERSION_TEXT = New System.Windows.Forms.TextBox
+        Me.Alive = New System.Windows.Forms.Label
+        Me.ALIVE_TEXT = New System.Windows.Forms.TextBox
+        Me.GBEvent = New System.Windows.Forms.GroupBox
+        Me.EStartPage = New System.Windows.Forms.Button
+        Me.EPrePage = New System.Windows.Forms.Button
+        Me.ENextPage = New System.Windows.Forms.Button
+        Me.EStart = New System.Windows.Forms.Button
+        Me.EStop = New System.Windows.Forms.Button
+        Me.LBEventTime = New System.Windows.Forms.Label
+        Me.ComboEvent = New System.Windows.Forms.ComboBox
+        Me.Talk = New System.Windows.Forms.Button
+        Me.Percent = New System.Windows.Forms.Label
+        Me.CBPercent = New System.Windows.Forms.ComboBox
+        Me.Timer3 = New System.Windows.Forms.Timer(Me.components)
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.ComboRsn = New System.Windows.Forms.ComboBox
+        Me.Resolution = New System.Windows.Forms.Label
+        Me.Format = New System.Windows.Forms.Label
+        Me.ComboFmt = New System.Windows.Forms.ComboBox
+        Me.RecMode = New System.Windows.Forms.Button
+        Me.GetMaxPPS = New System.Windows.Forms.Button
+        Me.PBTest = New System.Windows.Forms.Button
+        Me.PBTestStop = New System.Windows.Forms.Button
+        Me.TBUT = New System.Windows.Forms.TextBox
+        Me.UTCTime = New System.Windows.Forms.Label
+        Me.GetPosStr = New System.Windows.Forms.Button
+        Me.Full = New System.Windows.Forms.Button
+        Me.LabDDNS = New System.Windows.Forms.Label
+        Me.DDNS = New System.Windows.Forms.Button
+        Me.TDDNS = New System.Windows.Forms.TextBox
+        Me.EZRecord = New System.Windows.Forms.Button
+        Me.SwhDec = New System.Windows.Forms.Button
+        Me.FPBSnap = New System.Windows.Forms.Button
+        Me.FPBVT = New System.Windows.Forms.TextBox
+        Me.FPBVideoTime = New System.Windows.Forms.Label
+        Me.Button1 = New System.Windows.Forms.Button
+        Me.Button2 = New System.Windows.Forms.Button
+        Me.Button3 = New System.Windows.Forms.Button
+        Me.Button4 = New System.Windows.Forms.Button
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.PBStatus_Text = New System.Windows.Forms.TextBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.FileSize_Text = New System.Windows.Forms.TextBox
+        Me.Button5 = New System.Windows.Forms.Button
+        Me.SuspendLayout()
+        '
+        'UserName
+        '
+        Me.UserName.Location = New System.Drawing.Point(12, 12)
+        Me.UserName.Name = "UserName"
+        Me.UserName.Size = New System.Drawing.Size(130, 23)
+        Me.UserName.Text = "UserName"
+        '
+        'UserText
+        '
+        Me.UserText.Location = New System.Drawing.Point(148, 12)
+        Me.UserText.Name = "UserText"
+        Me.UserText.Size = New System.Drawing.Size(130, 23)
+        Me.UserText.Text = "UserText"
+        '
+        'PassWord
+        '
+        Me.PassWord.Location = New System.Drawing.Point(284, 12)
+        Me.PassWord.Name = "PassWord"
+        Me.PassWord.Size = New System.Drawing.Size(130, 23)
+        Me.PassWord.Text = "PassWord"
+        '
+        'PassText
+        '
+        Me.PassText.Location = New System.Drawing.Point(420, 12)
+        Me.PassText.Name = "PassText"
+        Me.PassText.Size = New System.Drawing.Size(130, 23)
+        Me.PassText.Text = "PassText"
+        '
+        'IP
+        '
+        Me.IP.Location = New System.Drawing.Point(12, 41)
+        Me.IP.Name = "IP"
+        Me.IP.Size = New System.Drawing.Size(130, 23)
+        Me.IP.Text = "IP"
+        '
+        'IPText
+        '
+        Me.IPText.Location = New System.Drawing.Point(148, 41)
+        Me.IPText.Name = "IPText"
+        Me.IPText.Size = New System.Drawing.Size(130, 23)
+        Me.IPText.Text = "IPText"
+        '
+        'Port
+        '
+        Me.Port.Location = New System.Drawing.Point(284, 41)
+        Me.Port.Name = "Port"
+        Me.Port.Size = New System.Drawing.Size(130, 23)
+        Me.Port.Text = "Port"
+        '
+        'PortText
+        '
+        Me.PortText.Location = New System.Drawing.Point(420, 41)
+        Me.PortText.Name = "PortText"
+        Me.PortText.Size = New System.Drawing.Size(130, 23)
+        Me.PortText.Text = "PortText"
+        '
+        'SelectIP
+        '
+        Me.SelectIP.Location = New System.Drawing.Point(12, 70)
+        Me.SelectIP.Name = "SelectIP"
+        Me.SelectIP.Size = New System.Drawing.Size(130, 23)
+        Me.SelectIP.Text = "SelectIP"
+        '
+        'ComboIP
+        '
+        Me.ComboIP.Location = New System.Drawing.Point(148, 70)
+        Me.ComboIP.Name = "ComboIP"
+        Me.ComboIP.Size = New System.Drawing.Size(130, 23)
+        Me.ComboIP.Text = "ComboIP"
+        '
+        'SelectChannel
+        '
+        Me.SelectChannel.Location = New System.Drawing.Point(284, 70)
+        Me.SelectChannel.Name = "SelectChannel"
+        Me.SelectChannel.Size = New System.Drawing.Size(130, 23)
+        Me.SelectChannel.Text = "SelectChannel"
+        '
+        'ComboCh
+        '
+        Me.ComboCh.Location = New System.Drawing.Point(420, 70)
+        Me.ComboCh.Name = "ComboCh"
+        Me.ComboCh.Size = New System.Drawing.Size(130, 23)
+        Me.ComboCh.Text = "ComboCh"
+        '
+        'BandWidth
+        '
+        Me.BandWidth.Location = New System.Drawing.Point(12, 99)
+        Me.BandWidth.Name = "BandWidth"
+        Me.BandWidth.Size = New System.Drawing.Size(130, 23)
+        Me.BandWidth.Text = "BandWidth"
+        '
+        'ComboBW
+        '
+        Me.ComboBW.Location = New System.Drawing.Point(148, 99)
+        Me.ComboBW.Name = "ComboBW"
+        Me.ComboBW.Size = New System.Drawing.Size(130, 23)
+        Me.ComboBW.Text = "ComboBW"
+        '
+        'Connect
+        '
+        Me.Connect.Location = New System.Drawing.Point(284, 99)
+        Me.Connect.Name = "Connect"
+        Me.Connect.Size = New System.Drawing.Size(130, 23)
+        Me.Connect.Text = "Connect"
+        '
+        'DisConnect
+        '
+        Me.DisConnect.Location = New System.Drawing.Point(420, 99)
+        Me.DisConnect.Name = "DisConnect"
+        Me.DisConnect.Size = New System.Drawing.Size(130, 23)
+        Me.DisConnect.Text = "DisConnect"
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.BackColor = System.Drawing.Color.Black
+        Me.PictureBox1.Location = New System.Drawing.Point(12, 132)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(640, 480)
+        '
+        'GB
+        '
+        Me.GB.Controls.Add(Me.GetConfig)
+        Me.GB.Controls.Add(Me.SetConfig)
+        Me.GB.Controls.Add(Me.DLConfig)
+        Me.GB.Controls.Add(Me.UPConfig)
+        Me.GB.Controls.Add(Me.ConfirmUPCFG)
+        Me.GB.Controls.Add(Me.UpFile)
+        Me.GB.Controls.Add(Me.Reboot)
+        Me.GB.Controls.Add(Me.GetLog)
+        Me.GB.Controls.Add(Me.ListMsg)
+        Me.GB.Controls.Add(Me.SetNS)
+        Me.GB.Controls.Add(Me.health)
+        Me.GB.Controls.Add(Me.SW_VERSION)
+        Me.GB.Controls.Add(Me.SW_VERSION_TEXT)
+        Me.GB.Controls.Add(Me.HW_VERSION)
+        Me.GB.Controls.Add(Me.HW_VERSION_TEXT)
+        Me.GB.Controls.Add(Me.Alive)
+        Me.GB.Controls.Add(Me.ALIVE_TEXT)
+        Me.GB.Controls.Add(Me.LabDDNS)
+        Me.GB.Controls.Add(Me.TDDNS)
+        Me.GB.Controls.Add(Me.DDNS)
+        Me.GB.Controls.Add(Me.GetPosStr)
+        Me.GB.Location = New System.Drawing.Point(714, 12)
+        Me.GB.Name = "GB"
+        Me.GB.Size = New System.Drawing.Size(690, 169)
+        Me.GB.Text = "GB"
+        '
+        'GetConfig
+        '
+        Me.GetConfig.Location = New System.Drawing.Point(8, 20)
+        Me.GetConfig.Name = "GetConfig"
+        Me.GetConfig.Size = New System.Drawing.Size(130, 23)
+        Me.GetConfig.Text = "GetConfig"
+        '
+        'SetConfig
+        '
+        Me.SetConfig.Location = New System.Drawing.Point(144, 20)
+        Me.SetConfig.Name = "SetConfig"
+        Me.SetConfig.Size = New System.Drawing.Size(130, 23)
+        Me.SetConfig.Text = "SetConfig"
+        '
+        'DLConfig
+        '
+        Me.DLConfig.Location = New System.Drawing.Point(280, 20)
+        Me.DLConfig.Name = "DLConfig"
+        Me.DLConfig.Size = New System.Drawing.Size(130, 23)
+        Me.DLConfig.Text = "DLConfig"
+        '
+        'UPConfig
+        '
+        Me.UPConfig.Location = New System.Drawing.Point(416, 20)
+        Me.UPConfig.Name = "UPConfig"
+        Me.UPConfig.Size = New System.Drawing.Size(130, 23)
+        Me.UPConfig.Text = "UPConfig"
+        '
+        'ConfirmUPCFG
+        '
+        Me.ConfirmUPCFG.Location = New System.Drawing.Point(552, 20)
+        Me.ConfirmUPCFG.Name = "ConfirmUPCFG"
+        Me.ConfirmUPCFG.Size = New System.Drawing.Size(130, 23)
+        Me.ConfirmUPCFG.Text = "ConfirmUPCFG"
+        '
+        'UpFile
+        '
+        Me.UpFile.Location = New System.Drawing.Point(8, 49)
+        Me.UpFile.Name = "UpFile"
+        Me.UpFile.Size = New System.Drawing.Size(130, 23)
+        Me.UpFile.Text = "UpFile"
+        '
+        'Reboot
+        '
+        Me.Reboot.Location = New System.Drawing.Point(144, 49)
+        Me.Reboot.Name = "Reboot"
+        Me.Reboot.Size = New System.Drawing.Size(130, 23)
+        Me.Reboot.Text = "Reboot"
+        '
+        'GetLog
+        '
+        Me.GetLog.Location = New System.Drawing.Point(280, 49)
+        Me.GetLog.Name = "GetLog"
+        Me.GetLog.Size = New System.Drawing.Size(130, 23)
+        Me.GetLog.Text = "GetLog"
+        '
+        'ListMsg
+        '
+        Me.ListMsg.Location = New System.Drawing.Point(416, 49)
+        Me.ListMsg.Name = "ListMsg"
+        Me.ListMsg.Size = New System.Drawing.Size(130, 23)
+        Me.ListMsg.Text = "ListMsg"
+        '
+        'SetNS
+        '
+        Me.SetNS.Location = New System.Drawing.Point(552, 49)
+        Me.SetNS.Name = "SetNS"
+        Me.SetNS.Size = New System.Drawing.Size(130, 23)
+        Me.SetNS.Text = "SetNS"
+        '
+        'health
+        '
+        Me.health.Location = New System.Drawing.Point(8, 78)
+        Me.health.Name = "health"
+        Me.health.Size = New System.Drawing.Size(130, 23)
+        Me.health.Text = "health"
+        '
+        'SW_VERSION
+        '
+        Me.SW_VERSION.Location = New System.Drawing.Point(144, 78)
+        Me.SW_VERSION.Name = "SW_VERSION"
+        Me.SW_VERSION.Size = New System.Drawing.Size(130, 23)
+        Me.SW_VERSION.Text = "SW_VERSION"
+        '
+        'SW_VERSION_TEXT
+        '
+        Me.SW_VERSION_TEXT.Location = New System.Drawing.Point(280, 78)
+        Me.SW_VERSION_TEXT.Name = "SW_VERSION_TEXT"
+        Me.SW_VERSION_TEXT.Size = New System.Drawing.Size(130, 23)
+        Me.SW_VERSION_TEXT.Text = "SW_VERSION_TEXT"
+        '
+        'HW_VERSION
+        '
+        Me.HW_VERSION.Location = New System.Drawing.Point(416, 78)
+        Me.HW_VERSION.Name = "HW_VERSION"
+        Me.HW_VERSION.Size = New System.Drawing.Size(130, 23)
+        Me.HW_VERSION.Text = "HW_VERSION"
+        '
+        'HW_VERSION_TEXT
+        '
+        Me.HW_VERSION_TEXT.Location = New System.Drawing.Point(552, 78)
+        Me.HW_VERSION_TEXT.Name = "HW_VERSION_TEXT"
+        Me.HW_VERSION_TEXT.Size = New System.Drawing.Size(130, 23)
+        Me.HW_VERSION_TEXT.Text = "HW_VERSION_TEXT"
+        '
+        'Alive
+        '
+        Me.Alive.Location = New System.Drawing.Point(8, 107)
+        Me.Alive.Name = "Alive"
+        Me.Alive.Size = New System.Drawing.Size(130, 23)
+        Me.Alive.Text = "Alive"
+        '
+        'ALIVE_TEXT
+        '
+        Me.ALIVE_TEXT.Location = New System.Drawing.Point(144, 107)
+        Me.ALIVE_TEXT.Name = "ALIVE_TEXT"
+        Me.ALIVE_TEXT.Size = New System.Drawing.Size(130, 23)
+        Me.ALIVE_TEXT.Text = "ALIVE_TEXT"
+        '
+        'LabDDNS
+        '
+        Me.LabDDNS.Location = New System.Drawing.Point(280, 107)
+        Me.LabDDNS.Name = "LabDDNS"
+        Me.LabDDNS.Size = New System.Drawing.Size(130, 23)
+        Me.LabDDNS.Text = "LabDDNS"
+        '
+        'TDDNS
+        '
+        Me.TDDNS.Location = New System.Drawing.Point(416, 107)
+        Me.TDDNS.Name = "TDDNS"
+        Me.TDDNS.Size = New System.Drawing.Size(130, 23)
+        Me.TDDNS.Text = "TDDNS"
+        '
+        'DDNS
+        '
+        Me.DDNS.Location = New System.Drawing.Point(552, 107)
+        Me.DDNS.Name = "DDNS"
+        Me.DDNS.Size = New System.Drawing.Size(130, 23)
+        Me.DDNS.Text = "DDNS"
+        '
+        'GetPosStr
+        '
+        Me.GetPosStr.Location = New System.Drawing.Point(8, 136)
+        Me.GetPosStr.Name = "GetPosStr"
+        Me.GetPosStr.Size = New System.Drawing.Size(130, 23)
+        Me.GetPosStr.Text = "GetPosStr"
+        '
+        'GBLive
+        '
+        Me.GBLive.Controls.Add(Me.Audio)
+        Me.GBLive.Controls.Add(Me.Talk)
+        Me.GBLive.Controls.Add(Me.Snap)
+        Me.GBLive.Controls.Add(Me.Draw)
+        Me.GBLive.Controls.Add(Me.Full)
+        Me.GBLive.Controls.Add(Me.SwhDec)
+        Me.GBLive.Controls.Add(Me.MState)
+        Me.GBLive.Controls.Add(Me.AState)
+        Me.GBLive.Controls.Add(Me.LState)
+        Me.GBLive.Controls.Add(Me.GetMotion)
+        Me.GBLive.Controls.Add(Me.DVRTime)
+        Me.GBLive.Controls.Add(Me.TBDT)
+        Me.GBLive.Controls.Add(Me.VideoTime)
+        Me.GBLive.Controls.Add(Me.TBVT)
+        Me.GBLive.Controls.Add(Me.UTCTime)
+        Me.GBLive.Controls.Add(Me.TBUT)
+        Me.GBLive.Location = New System.Drawing.Point(714, 187)
+        Me.GBLive.Name = "GBLive"
+        Me.GBLive.Size = New System.Drawing.Size(690, 140)
+        Me.GBLive.Text = "GBLive"
+        '
+        'Audio
+        '
+        Me.Audio.Location = New System.Drawing.Point(8, 20)
+        Me.Audio.Name = "Audio"
+        Me.Audio.Size = New System.Drawing.Size(130, 23)
+        Me.Audio.Text = "Audio"
+        '
+        'Talk
+        '
+        Me.Talk.Location = New System.Drawing.Point(144, 20)
+        Me.Talk.Name = "Talk"
+        Me.Talk.Size = New System.Drawing.Size(130, 23)
+        Me.Talk.Text = "Talk"
+        '
+        'Snap
+        '
+        Me.Snap.Location = New System.Drawing.Point(280, 20)
+        Me.Snap.Name = "Snap"
+        Me.Snap.Size = New System.Drawing.Size(130, 23)
+        Me.Snap.Text = "Snap"
+        '
+        'Draw
+        '
+        Me.Draw.Location = New System.Drawing.Point(416, 20)
+        Me.Draw.Name = "Draw"
+        Me.Draw.Size = New System.Drawing.Size(130, 23)
+        Me.Draw.Text = "Draw"
+        '
+        'Full
+        '
+        Me.Full.Location = New System.Drawing.Point(552, 20)
+        Me.Full.Name = "Full"
+        Me.Full.Size = New System.Drawing.Size(130, 23)
+        Me.Full.Text = "Full"
+        '
+        'SwhDec
+        '
+        Me.SwhDec.Location = New System.Drawing.Point(8, 49)
+        Me.SwhDec.Name = "SwhDec"
+        Me.SwhDec.Size = New System.Drawing.Size(130, 23)
+        Me.SwhDec.Text = "SwhDec"
+        '
+        'MState
+        '
+        Me.MState.Location = New System.Drawing.Point(144, 49)
+        Me.MState.Name = "MState"
+        Me.MState.Size = New System.Drawing.Size(130, 23)
+        Me.MState.Text = "MState"
+        '
+        'AState
+        '
+        Me.AState.Location = New System.Drawing.Point(280, 49)
+        Me.AState.Name = "AState"
+        Me.AState.Size = New System.Drawing.Size(130, 23)
+        Me.AState.Text = "AState"
+        '
+        'LState
+        '
+        Me.LState.Location = New System.Drawing.Point(416, 49)
+        Me.LState.Name = "LState"
+        Me.LState.Size = New System.Drawing.Size(130, 23)
+        Me.LState.Text = "LState"
+        '
+        'GetMotion
+        '
+        Me.GetMotion.Location = New System.Drawing.Point(552, 49)
+        Me.GetMotion.Name = "GetMotion"
+        Me.GetMotion.Size = New System.Drawing.Size(130, 23)
+        Me.GetMotion.Text = "GetMotion"
+        '
+        'DVRTime
+        '
+        Me.DVRTime.Location = New System.Drawing.Point(8, 78)
+        Me.DVRTime.Name = "DVRTime"
+        Me.DVRTime.Size = New System.Drawing.Size(130, 23)
+        Me.DVRTime.Text = "DVRTime"
+        '
+        'TBDT
+        '
+        Me.TBDT.Location = New System.Drawing.Point(144, 78)
+        Me.TBDT.Name = "TBDT"
+        Me.TBDT.Size = New System.Drawing.Size(130, 23)
+        Me.TBDT.Text = "TBDT"
+        '
+        'VideoTime
+        '
+        Me.VideoTime.Location = New System.Drawing.Point(280, 78)
+        Me.VideoTime.Name = "VideoTime"
+        Me.VideoTime.Size = New System.Drawing.Size(130, 23)
+        Me.VideoTime.Text = "VideoTime"
+        '
+        'TBVT
+        '
+        Me.TBVT.Location = New System.Drawing.Point(416, 78)
+        Me.TBVT.Name = "TBVT"
+        Me.TBVT.Size = New System.Drawing.Size(130, 23)
+        Me.TBVT.Text = "TBVT"
+        '
+        'UTCTime
+        '
+        Me.UTCTime.Location = New System.Drawing.Point(552, 78)
+        Me.UTCTime.Name = "UTCTime"
+        Me.UTCTime.Size = New System.Drawing.Size(130, 23)
+        Me.UTCTime.Text = "UTCTime"
+        '
+        'TBUT
+        '
+        Me.TBUT.Location = New System.Drawing.Point(8, 107)
+        Me.TBUT.Name = "TBUT"
+        Me.TBUT.Size = New System.Drawing.Size(130, 23)
+        Me.TBUT.Text = "TBUT"
+        '
+        'PTZGB
+        '
+        Me.PTZGB.Controls.Add(Me.SelGoPreset)
+        Me.PTZGB.Controls.Add(Me.ComboGoPreset)
+        Me.PTZGB.Controls.Add(Me.GoPreset)
+        Me.PTZGB.Controls.Add(Me.SelSetPreset)
+        Me.PTZGB.Controls.Add(Me.ComboSetpreset)
+        Me.PTZGB.Controls.Add(Me.SetPreset)
+        Me.PTZGB.Controls.Add(Me.Percent)
+        Me.PTZGB.Controls.Add(Me.CBPercent)
+        Me.PTZGB.Controls.Add(Me.PTZUp)
+        Me.PTZGB.Controls.Add(Me.PTZDown)
+        Me.PTZGB.Controls.Add(Me.PTZLeft)
+        Me.PTZGB.Controls.Add(Me.PTZRight)
+        Me.PTZGB.Controls.Add(Me.ZoomIn)
+        Me.PTZGB.Controls.Add(Me.ZoomOut)
+        Me.PTZGB.Controls.Add(Me.FocusNear)
+        Me.PTZGB.Controls.Add(Me.FocusFar)
+        Me.PTZGB.Controls.Add(Me.AutoFocus)
+        Me.PTZGB.Controls.Add(Me.IRISOpen)
+        Me.PTZGB.Controls.Add(Me.IRISClose)
+        Me.PTZGB.Location = New System.Drawing.Point(714, 333)
+        Me.PTZGB.Name = "PTZGB"
+        Me.PTZGB.Size = New System.Drawing.Size(690, 140)
+        Me.PTZGB.Text = "PTZGB"
+        '
+        'SelGoPreset
+        '
+        Me.SelGoPreset.Location = New System.Drawing.Point(8, 20)
+        Me.SelGoPreset.Name = "SelGoPreset"
+        Me.SelGoPreset.Size = New System.Drawing.Size(130, 23)
+        Me.SelGoPreset.Text = "SelGoPreset"
+        '
+        'ComboGoPreset
+        '
+        Me.ComboGoPreset.Location = New System.Drawing.Point(144, 20)
+        Me.ComboGoPreset.Name = "ComboGoPreset"
+        Me.ComboGoPreset.Size = New System.Drawing.Size(130, 23)
+        Me.ComboGoPreset.Text = "ComboGoPreset"
+        '
+        'GoPreset
+        '
+        Me.GoPreset.Location = New System.Drawing.Point(280, 20)
+        Me.GoPreset.Name = "GoPreset"
+        Me.GoPreset.Size = New System.Drawing.Size(130, 23)
+        Me.GoPreset.Text = "GoPreset"
+        '
+        'SelSetPreset
+        '
+        Me.SelSetPreset.Location = New System.Drawing.Point(416, 20)
+        Me.SelSetPreset.Name = "SelSetPreset"
+        Me.SelSetPreset.Size = New System.Drawing.Size(130, 23)
+        Me.SelSetPreset.Text = "SelSetPreset"
+        '
+        'ComboSetpreset
+        '
+        Me.ComboSetpreset.Location = New System.Drawing.Point(552, 20)
+        Me.ComboSetpreset.Name = "ComboSetpreset"
+        Me.ComboSetpreset.Size = New System.Drawing.Size(130, 23)
+        Me.ComboSetpreset.Text = "ComboSetpreset"
+        '
+        'SetPreset
+        '
+        Me.SetPreset.Location = New System.Drawing.Point(8, 49)
+        Me.SetPreset.Name = "SetPreset"
+        Me.SetPreset.Size = New System.Drawing.Size(130, 23)
+        Me.SetPreset.Text = "SetPreset"
+        '
+        'Percent
+        '
+        Me.Percent.Location = New System.Drawing.Point(144, 49)
+        Me.Percent.Name = "Percent"
+        Me.Percent.Size = New System.Drawing.Size(130, 23)
+        Me.Percent.Text = "Percent"
+        '
+        'CBPercent
+        '
+        Me.CBPercent.Location = New System.Drawing.Point(280, 49)
+        Me.CBPercent.Name = "CBPercent"
+        Me.CBPercent.Size = New System.Drawing.Size(130, 23)
+        Me.CBPercent.Text = "CBPercent"
+        '
+        'PTZUp
+        '
+        Me.PTZUp.Location = New System.Drawing.Point(416, 49)
+        Me.PTZUp.Name = "PTZUp"
+        Me.PTZUp.Size = New System.Drawing.Size(130, 23)
+        Me.PTZUp.Text = "PTZUp"
+        '
+        'PTZDown
+        '
+        Me.PTZDown.Location = New System.Drawing.Point(552, 49)
+        Me.PTZDown.Name = "PTZDown"
+        Me.PTZDown.Size = New System.Drawing.Size(130, 23)
+        Me.PTZDown.Text = "PTZDown"
+        '
+        'PTZLeft
+        '
+        Me.PTZLeft.Location = New System.Drawing.Point(8, 78)
+        Me.PTZLeft.Name = "PTZLeft"
+        Me.PTZLeft.Size = New System.Drawing.Size(130, 23)
+        Me.PTZLeft.Text = "PTZLeft"
+        '
+        'PTZRight
+        '
+        Me.PTZRight.Location = New System.Drawing.Point(144, 78)
+        Me.PTZRight.Name = "PTZRight"
+        Me.PTZRight.Size = New System.Drawing.Size(130, 23)
+        Me.PTZRight.Text = "PTZRight"
+        '
+        'ZoomIn
+        '
+        Me.ZoomIn.Location = New System.Drawing.Point(280, 78)
+        Me.ZoomIn.Name = "ZoomIn"
+        Me.ZoomIn.Size = New System.Drawing.Size(130, 23)
+        Me.ZoomIn.Text = "ZoomIn"
+        '
+        'ZoomOut
+        '
+        Me.ZoomOut.Location = New System.Drawing.Point(416, 78)
+        Me.ZoomOut.Name = "ZoomOut"
+        Me.ZoomOut.Size = New System.Drawing.Size(130, 23)
+        Me.ZoomOut.Text = "ZoomOut"
+        '
+        'FocusNear
+        '
+        Me.FocusNear.Location = New System.Drawing.Point(552, 78)
+        Me.FocusNear.Name = "FocusNear"
+        Me.FocusNear.Size = New System.Drawing.Size(130, 23)
+        Me.FocusNear.Text = "FocusNear"
+        '
+        'FocusFar
+        '
+        Me.FocusFar.Location = New System.Drawing.Point(8, 107)
+        Me.FocusFar.Name = "FocusFar"
+        Me.FocusFar.Size = New System.Drawing.Size(130, 23)
+        Me.FocusFar.Text = "FocusFar"
+        '
+        'AutoFocus
+        '
+        Me.AutoFocus.Location = New System.Drawing.Point(144, 107)
+        Me.AutoFocus.Name = "AutoFocus"
+        Me.AutoFocus.Size = New System.Drawing.Size(130, 23)
+        Me.AutoFocus.Text = "AutoFocus"
+        '
+        'IRISOpen
+        '
+        Me.IRISOpen.Location = New System.Drawing.Point(280, 107)
+        Me.IRISOpen.Name = "IRISOpen"
+        Me.IRISOpen.Size = New System.Drawing.Size(130, 23)
+        Me.IRISOpen.Text = "IRISOpen"
+        '
+        'IRISClose
+        '
+        Me.IRISClose.Location = New System.Drawing.Point(416, 107)
+        Me.IRISClose.Name = "IRISClose"
+        Me.IRISClose.Size = New System.Drawing.Size(130, 23)
+        Me.IRISClose.Text = "IRISClose"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Resolution)
+        Me.GroupBox1.Controls.Add(Me.ComboRsn)
+        Me.GroupBox1.Controls.Add(Me.Format)
+        Me.GroupBox1.Controls.Add(Me.ComboFmt)
+        Me.GroupBox1.Controls.Add(Me.GetMaxPPS)
+        Me.GroupBox1.Location = New System.Drawing.Point(714, 479)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(690, 53)
+        Me.GroupBox1.Text = "GroupBox1"
+        '
+        'Resolution
+        '
+        Me.Resolution.Location = New System.Drawing.Point(8, 20)
+        Me.Resolution.Name = "Resolution"
+        Me.Resolution.Size = New System.Drawing.Size(130, 23)
+        Me.Resolution.Text = "Resolution"
+        '
+        'ComboRsn
+        '
+        Me.ComboRsn.Location = New System.Drawing.Point(144, 20)
+        Me.ComboRsn.Name = "ComboRsn"
+        Me.ComboRsn.Size = New System.Drawing.Size(130, 23)
+        Me.ComboRsn.Text = "ComboRsn"
+        '
+        'Format
+        '
+        Me.Format.Location = New System.Drawing.Point(280, 20)
+        Me.Format.Name = "Format"
+        Me.Format.Size = New System.Drawing.Size(130, 23)
+        Me.Format.Text = "Format"
+        '
+        'ComboFmt
+        '
+        Me.ComboFmt.Location = New System.Drawing.Point(416, 20)
+        Me.ComboFmt.Name = "ComboFmt"
+        Me.ComboFmt.Size = New System.Drawing.Size(130, 23)
+        Me.ComboFmt.Text = "ComboFmt"
+        '
+        'GetMaxPPS
+        '
+        Me.GetMaxPPS.Location = New System.Drawing.Point(552, 20)
+        Me.GetMaxPPS.Name = "GetMaxPPS"
+        Me.GetMaxPPS.Size = New System.Drawing.Size(130, 23)
+        Me.GetMaxPPS.Text = "GetMaxPPS"
+        '
+        'GBNONSHOW
+        '
+        Me.GBNONSHOW.Controls.Add(Me.Button1)
+        Me.GBNONSHOW.Controls.Add(Me.Button2)
+        Me.GBNONSHOW.Controls.Add(Me.Button3)
+        Me.GBNONSHOW.Controls.Add(Me.Button4)
+        Me.GBNONSHOW.Controls.Add(Me.Button5)
+        Me.GBNONSHOW.Location = New System.Drawing.Point(714, 538)
+        Me.GBNONSHOW.Name = "GBNONSHOW"
+        Me.GBNONSHOW.Size = New System.Drawing.Size(690, 53)
+        Me.GBNONSHOW.Text = "GBNONSHOW"
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(8, 20)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(130, 23)
+        Me.Button1.Text = "Button1"
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(144, 20)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(130, 23)
+        Me.Button2.Text = "Button2"
+        '
+        'Button3
+        '
+        Me.Button3.Location = New System.Drawing.Point(280, 20)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(130, 23)
+        Me.Button3.Text = "Button3"
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(416, 20)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(130, 23)
+        Me.Button4.Text = "Button4"
+        '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(552, 20)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(130, 23)
+        Me.Button5.Text = "Button5"
+        '
+        'GBRecord
+        '
+        Me.GBRecord.Controls.Add(Me.Record)
+        Me.GBRecord.Controls.Add(Me.RecStop)
+        Me.GBRecord.Controls.Add(Me.EZRecord)
+        Me.GBRecord.Controls.Add(Me.RecMode)
+        Me.GBRecord.Location = New System.Drawing.Point(714, 597)
+        Me.GBRecord.Name = "GBRecord"
+        Me.GBRecord.Size = New System.Drawing.Size(690, 53)
+        Me.GBRecord.Text = "GBRecord"
+        '
+        'Record
+        '
+        Me.Record.Location = New System.Drawing.Point(8, 20)
+        Me.Record.Name = "Record"
+        Me.Record.Size = New System.Drawing.Size(130, 23)
+        Me.Record.Text = "Record"
+        '
+        'RecStop
+        '
+        Me.RecStop.Location = New System.Drawing.Point(144, 20)
+        Me.RecStop.Name = "RecStop"
+        Me.RecStop.Size = New System.Drawing.Size(130, 23)
+        Me.RecStop.Text = "RecStop"
+        '
+        'EZRecord
+        '
+        Me.EZRecord.Location = New System.Drawing.Point(280, 20)
+        Me.EZRecord.Name = "EZRecord"
+        Me.EZRecord.Size = New System.Drawing.Size(130, 23)
+        Me.EZRecord.Text = "EZRecord"
+        '
+        'RecMode
+        '
+        Me.RecMode.Location = New System.Drawing.Point(416, 20)
+        Me.RecMode.Name = "RecMode"
+        Me.RecMode.Size = New System.Drawing.Size(130, 23)
+        Me.RecMode.Text = "RecMode"
+        '
+        'GBVStream
+        '
+        Me.GBVStream.Controls.Add(Me.which_kind_of_stream)
+        Me.GBVStream.Controls.Add(Me.CombGStream)
+        Me.GBVStream.Controls.Add(Me.GetVStream)
+        Me.GBVStream.Controls.Add(Me.StreamKPBS)
+        Me.GBVStream.Controls.Add(Me.ComboKPBS)
+        Me.GBVStream.Controls.Add(Me.SetVS)
+        Me.GBVStream.Location = New System.Drawing.Point(714, 656)
+        Me.GBVStream.Name = "GBVStream"
+        Me.GBVStream.Size = New System.Drawing.Size(690, 82)
+        Me.GBVStream.Text = "GBVStream"
+        '
+        'which_kind_of_stream
+        '
+        Me.which_kind_of_stream.Location = New System.Drawing.Point(8, 20)
+        Me.which_kind_of_stream.Name = "which_kind_of_stream"
+        Me.which_kind_of_stream.Size = New System.Drawing.Size(130, 23)
+        Me.which_kind_of_stream.Text = "which_kind_of_stream"
+        '
+        'CombGStream
+        '
+        Me.CombGStream.Location = New System.Drawing.Point(144, 20)
+        Me.CombGStream.Name = "CombGStream"
+        Me.CombGStream.Size = New System.Drawing.Size(130, 23)
+        Me.CombGStream.Text = "CombGStream"
+        '
+        'GetVStream
+        '
+        Me.GetVStream.Location = New System.Drawing.Point(280, 20)
+        Me.GetVStream.Name = "GetVStream"
+        Me.GetVStream.Size = New System.Drawing.Size(130, 23)
+        Me.GetVStream.Text = "GetVStream"
+        '
+        'StreamKPBS
+        '
+        Me.StreamKPBS.Location = New System.Drawing.Point(8, 49)
+        Me.StreamKPBS.Name = "StreamKPBS"
+        Me.StreamKPBS.Size = New System.Drawing.Size(130, 23)
+        Me.StreamKPBS.Text = "StreamKPBS"
+        '
+        'ComboKPBS
+        '
+        Me.ComboKPBS.Location = New System.Drawing.Point(144, 49)
+        Me.ComboKPBS.Name = "ComboKPBS"
+        Me.ComboKPBS.Size = New System.Drawing.Size(130, 23)
+        Me.ComboKPBS.Text = "ComboKPBS"
+        '
+        'SetVS
+        '
+        Me.SetVS.Location = New System.Drawing.Point(280, 49)
+        Me.SetVS.Name = "SetVS"
+        Me.SetVS.Size = New System.Drawing.Size(130, 23)
+        Me.SetVS.Text = "SetVS"
+        '
+        'GBEvent
+        '
+        Me.GBEvent.Controls.Add(Me.LBEventTime)
+        Me.GBEvent.Controls.Add(Me.ComboEvent)
+        Me.GBEvent.Controls.Add(Me.EStart)
+        Me.GBEvent.Controls.Add(Me.EStop)
+        Me.GBEvent.Controls.Add(Me.EStartPage)
+        Me.GBEvent.Controls.Add(Me.EPrePage)
+        Me.GBEvent.Controls.Add(Me.ENextPage)
+        Me.GBEvent.Location = New System.Drawing.Point(714, 744)
+        Me.GBEvent.Name = "GBEvent"
+        Me.GBEvent.Size = New System.Drawing.Size(690, 82)
+        Me.GBEvent.Text = "GBEvent"
+        '
+        'LBEventTime
+        '
+        Me.LBEventTime.Location = New System.Drawing.Point(8, 20)
+        Me.LBEventTime.Name = "LBEventTime"
+        Me.LBEventTime.Size = New System.Drawing.Size(130, 23)
+        Me.LBEventTime.Text = "LBEventTime"
+        '
+        'ComboEvent
+        '
+        Me.ComboEvent.Location = New System.Drawing.Point(144, 20)
+        Me.ComboEvent.Name = "ComboEvent"
+        Me.ComboEvent.Size = New System.Drawing.Size(130, 23)
+        Me.ComboEvent.Text = "ComboEvent"
+        '
+        'EStart
+        '
+        Me.EStart.Location = New System.Drawing.Point(280, 20)
+        Me.EStart.Name = "EStart"
+        Me.EStart.Size = New System.Drawing.Size(130, 23)
+        Me.EStart.Text = "EStart"
+        '
+        'EStop
+        '
+        Me.EStop.Location = New System.Drawing.Point(416, 20)
+        Me.EStop.Name = "EStop"
+        Me.EStop.Size = New System.Drawing.Size(130, 23)
+        Me.EStop.Text = "EStop"
+        '
+        'EStartPage
+        '
+        Me.EStartPage.Location = New System.Drawing.Point(8, 49)
+        Me.EStartPage.Name = "EStartPage"
+        Me.EStartPage.Size = New System.Drawing.Size(130, 23)
+        Me.EStartPage.Text = "EStartPage"
+        '
+        'EPrePage
+        '
+        Me.EPrePage.Location = New System.Drawing.Point(144, 49)
+        Me.EPrePage.Name = "EPrePage"
+        Me.EPrePage.Size = New System.Drawing.Size(130, 23)
+        Me.EPrePage.Text = "EPrePage"
+        '
+        'ENextPage
+        '
+        Me.ENextPage.Location = New System.Drawing.Point(280, 49)
+        Me.ENextPage.Name = "ENextPage"
+        Me.ENextPage.Size = New System.Drawing.Size(130, 23)
+        Me.ENextPage.Text = "ENextPage"
+        '
+        'GBArchive
+        '
+        Me.GBArchive.Controls.Add(Me.SelArcTime)
+        Me.GBArchive.Controls.Add(Me.ComboArc)
+        Me.GBArchive.Controls.Add(Me.GetArcTime)
+        Me.GBArchive.Controls.Add(Me.StartArchive)
+        Me.GBArchive.Controls.Add(Me.StopArc)
+        Me.GBArchive.Controls.Add(Me.Label2)
+        Me.GBArchive.Controls.Add(Me.FileSize_Text)
+        Me.GBArchive.Location = New System.Drawing.Point(714, 832)
+        Me.GBArchive.Name = "GBArchive"
+        Me.GBArchive.Size = New System.Drawing.Size(690, 82)
+        Me.GBArchive.Text = "GBArchive"
+        '
+        'SelArcTime
+        '
+        Me.SelArcTime.Location = New System.Drawing.Point(8, 20)
+        Me.SelArcTime.Name = "SelArcTime"
+        Me.SelArcTime.Size = New System.Drawing.Size(130, 23)
+        Me.SelArcTime.Text = "SelArcTime"
+        '
+        'ComboArc
+        '
+        Me.ComboArc.Location = New System.Drawing.Point(144, 20)
+        Me.ComboArc.Name = "ComboArc"
+        Me.ComboArc.Size = New System.Drawing.Size(130, 23)
+        Me.ComboArc.Text = "ComboArc"
+        '
+        'GetArcTime
+        '
+        Me.GetArcTime.Location = New System.Drawing.Point(280, 20)
+        Me.GetArcTime.Name = "GetArcTime"
+        Me.GetArcTime.Size = New System.Drawing.Size(130, 23)
+        Me.GetArcTime.Text = "GetArcTime"
+        '
+        'StartArchive
+        '
+        Me.StartArchive.Location = New System.Drawing.Point(416, 20)
+        Me.StartArchive.Name = "StartArchive"
+        Me.StartArchive.Size = New System.Drawing.Size(130, 23)
+        Me.StartArchive.Text = "StartArchive"
+        '
+        'StopArc
+        '
+        Me.StopArc.Location = New System.Drawing.Point(8, 49)
+        Me.StopArc.Name = "StopArc"
+        Me.StopArc.Size = New System.Drawing.Size(130, 23)
+        Me.StopArc.Text = "StopArc"
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(144, 49)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(130, 23)
+        Me.Label2.Text = "Label2"
+        '
+        'FileSize_Text
+        '
+        Me.FileSize_Text.Location = New System.Drawing.Point(280, 49)
+        Me.FileSize_Text.Name = "FileSize_Text"
+        Me.FileSize_Text.Size = New System.Drawing.Size(130, 23)
+        Me.FileSize_Text.Text = "FileSize_Text"
+        '
+        'PBGB
+        '
+        Me.PBGB.Controls.Add(Me.SelPBTime)
+        Me.PBGB.Controls.Add(Me.ComboPBT)
+        Me.PBGB.Controls.Add(Me.GetPBTime)
+        Me.PBGB.Controls.Add(Me.PlayBack)
+        Me.PBGB.Controls.Add(Me.PBStop)
+        Me.PBGB.Controls.Add(Me.PBPause)
+        Me.PBGB.Controls.Add(Me.PBFastForawrd)
+        Me.PBGB.Controls.Add(Me.PBFastRewind)
+        Me.PBGB.Controls.Add(Me.PBStepForward)
+        Me.PBGB.Controls.Add(Me.PBStepRewind)
+        Me.PBGB.Controls.Add(Me.PBTest)
+        Me.PBGB.Controls.Add(Me.PBTestStop)
+        Me.PBGB.Controls.Add(Me.Label1)
+        Me.PBGB.Controls.Add(Me.PBStatus_Text)
+        Me.PBGB.Controls.Add(Me.TrackBar1)
+        Me.PBGB.Location = New System.Drawing.Point(12, 620)
+        Me.PBGB.Name = "PBGB"
+        Me.PBGB.Size = New System.Drawing.Size(690, 162)
+        Me.PBGB.Text = "PBGB"
+        '
+        'SelPBTime
+        '
+        Me.SelPBTime.Location = New System.Drawing.Point(8, 20)
+        Me.SelPBTime.Name = "SelPBTime"
+        Me.SelPBTime.Size = New System.Drawing.Size(130, 23)
+        Me.SelPBTime.Text = "SelPBTime"
+        '
+        'ComboPBT
+        '
+        Me.ComboPBT.Location = New System.Drawing.Point(144, 20)
+        Me.ComboPBT.Name = "ComboPBT"
+        Me.ComboPBT.Size = New System.Drawing.Size(130, 23)
+        Me.ComboPBT.Text = "ComboPBT"
+        '
+        'GetPBTime
+        '
+        Me.GetPBTime.Location = New System.Drawing.Point(280, 20)
+        Me.GetPBTime.Name = "GetPBTime"
+        Me.GetPBTime.Size = New System.Drawing.Size(130, 23)
+        Me.GetPBTime.Text = "GetPBTime"
+        '
+        'PlayBack
+        '
+        Me.PlayBack.Location = New System.Drawing.Point(416, 20)
+        Me.PlayBack.Name = "PlayBack"
+        Me.PlayBack.Size = New System.Drawing.Size(130, 23)
+        Me.PlayBack.Text = "PlayBack"
+        '
+        'PBStop
+        '
+        Me.PBStop.Location = New System.Drawing.Point(552, 20)
+        Me.PBStop.Name = "PBStop"
+        Me.PBStop.Size = New System.Drawing.Size(130, 23)
+        Me.PBStop.Text = "PBStop"
+        '
+        'PBPause
+        '
+        Me.PBPause.Location = New System.Drawing.Point(8, 49)
+        Me.PBPause.Name = "PBPause"
+        Me.PBPause.Size = New System.Drawing.Size(130, 23)
+        Me.PBPause.Text = "PBPause"
+        '
+        'PBFastForawrd
+        '
+        Me.PBFastForawrd.Location = New System.Drawing.Point(144, 49)
+        Me.PBFastForawrd.Name = "PBFastForawrd"
+        Me.PBFastForawrd.Size = New System.Drawing.Size(130, 23)
+        Me.PBFastForawrd.Text = "PBFastForawrd"
+        '
+        'PBFastRewind
+        '
+        Me.PBFastRewind.Location = New System.Drawing.Point(280, 49)
+        Me.PBFastRewind.Name = "PBFastRewind"
+        Me.PBFastRewind.Size = New System.Drawing.Size(130, 23)
+        Me.PBFastRewind.Text = "PBFastRewind"
+        '
+        'PBStepForward
+        '
+        Me.PBStepForward.Location = New System.Drawing.Point(416, 49)
+        Me.PBStepForward.Name = "PBStepForward"
+        Me.PBStepForward.Size = New System.Drawing.Size(130, 23)
+        Me.PBStepForward.Text = "PBStepForward"
+        '
+        'PBStepRewind
+        '
+        Me.PBStepRewind.Location = New System.Drawing.Point(552, 49)
+        Me.PBStepRewind.Name = "PBStepRewind"
+        Me.PBStepRewind.Size = New System.Drawing.Size(130, 23)
+        Me.PBStepRewind.Text = "PBStepRewind"
+        '
+        'PBTest
+        '
+        Me.PBTest.Location = New System.Drawing.Point(8, 78)
+        Me.PBTest.Name = "PBTest"
+        Me.PBTest.Size = New System.Drawing.Size(130, 23)
+        Me.PBTest.Text = "PBTest"
+        '
+        'PBTestStop
+        '
+        Me.PBTestStop.Location = New System.Drawing.Point(144, 78)
+        Me.PBTestStop.Name = "PBTestStop"
+        Me.PBTestStop.Size = New System.Drawing.Size(130, 23)
+        Me.PBTestStop.Text = "PBTestStop"
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(280, 78)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(130, 23)
+        Me.Label1.Text = "Label1"
+        '
+        'PBStatus_Text
+        '
+        Me.PBStatus_Text.Location = New System.Drawing.Point(416, 78)
+        Me.PBStatus_Text.Name = "PBStatus_Text"
+        Me.PBStatus_Text.Size = New System.Drawing.Size(130, 23)
+        Me.PBStatus_Text.Text = "PBStatus_Text"
+        '
+        'TrackBar1
+        '
+        Me.TrackBar1.Location = New System.Drawing.Point(8, 107)
+        Me.TrackBar1.Name = "TrackBar1"
+        Me.TrackBar1.Size = New System.Drawing.Size(674, 45)
+        '
+        'GBFileProcess
+        '
+        Me.GBFileProcess.Controls.Add(Me.SelectFPB)
+        Me.GBFileProcess.Controls.Add(Me.ComboFPB)
+        Me.GBFileProcess.Controls.Add(Me.FPBOpen)
+        Me.GBFileProcess.Controls.Add(Me.FPBClose)
+        Me.GBFileProcess.Controls.Add(Me.FPBStop)
+        Me.GBFileProcess.Controls.Add(Me.FPBPause)
+        Me.GBFileProcess.Controls.Add(Me.FPBResume)
+        Me.GBFileProcess.Controls.Add(Me.FPBForward)
+        Me.GBFileProcess.Controls.Add(Me.FPBRewind)
+        Me.GBFileProcess.Controls.Add(Me.FPBForWAdv)
+        Me.GBFileProcess.Controls.Add(Me.FPBReWAdv)
+        Me.GBFileProcess.Controls.Add(Me.FPBAudio)
+        Me.GBFileProcess.Controls.Add(Me.FPBSnap)
+        Me.GBFileProcess.Controls.Add(Me.FPBThread)
+        Me.GBFileProcess.Controls.Add(Me.FPBMState)
+        Me.GBFileProcess.Controls.Add(Me.FPBAState)
+        Me.GBFileProcess.Controls.Add(Me.FPBLState)
+        Me.GBFileProcess.Controls.Add(Me.FPBVideoTime)
+        Me.GBFileProcess.Controls.Add(Me.FPBVT)
+        Me.GBFileProcess.Controls.Add(Me.frame1)
+        Me.GBFileProcess.Controls.Add(Me.frame2)
+        Me.GBFileProcess.Controls.Add(Me.ftime1)
+        Me.GBFileProcess.Controls.Add(Me.ftime2)
+        Me.GBFileProcess.Controls.Add(Me.TrackBar2)
+        Me.GBFileProcess.Location = New System.Drawing.Point(12, 788)
+        Me.GBFileProcess.Name = "GBFileProcess"
+        Me.GBFileProcess.Size = New System.Drawing.Size(690, 220)
+        Me.GBFileProcess.Text = "GBFileProcess"
+        '
+        'SelectFPB
+        '
+        Me.SelectFPB.Location = New System.Drawing.Point(8, 20)
+        Me.SelectFPB.Name = "SelectFPB"
+        Me.SelectFPB.Size = New System.Drawing.Size(130, 23)
+        Me.SelectFPB.Text = "SelectFPB"
+        '
+        'ComboFPB
+        '
+        Me.ComboFPB.Location = New System.Drawing.Point(144, 20)
+        Me.ComboFPB.Name = "ComboFPB"
+        Me.ComboFPB.Size = New System.Drawing.Size(130, 23)
+        Me.ComboFPB.Text = "ComboFPB"
+        '
+        'FPBOpen
+        '
+        Me.FPBOpen.Location = New System.Drawing.Point(280, 20)
+        Me.FPBOpen.Name = "FPBOpen"
+        Me.FPBOpen.Size = New System.Drawing.Size(130, 23)
+        Me.FPBOpen.Text = "FPBOpen"
+        '
+        'FPBClose
+        '
+        Me.FPBClose.Location = New System.Drawing.Point(416, 20)
+        Me.FPBClose.Name = "FPBClose"
+        Me.FPBClose.Size = New System.Drawing.Size(130, 23)
+        Me.FPBClose.Text = "FPBClose"
+        '
+        'FPBStop
+        '
+        Me.FPBStop.Location = New System.Drawing.Point(552, 20)
+        Me.FPBStop.Name = "FPBStop"
+        Me.FPBStop.Size = New System.Drawing.Size(130, 23)
+        Me.FPBStop.Text = "FPBStop"
+        '
+        'FPBPause
+        '
+        Me.FPBPause.Location = New System.Drawing.Point(8, 49)
+        Me.FPBPause.Name = "FPBPause"
+        Me.FPBPause.Size = New System.Drawing.Size(130, 23)
+        Me.FPBPause.Text = "FPBPause"
+        '
+        'FPBResume
+        '
+        Me.FPBResume.Location = New System.Drawing.Point(144, 49)
+        Me.FPBResume.Name = "FPBResume"
+        Me.FPBResume.Size = New System.Drawing.Size(130, 23)
+        Me.FPBResume.Text = "FPBResume"
+        '
+        'FPBForward
+        '
+        Me.FPBForward.Location = New System.Drawing.Point(280, 49)
+        Me.FPBForward.Name = "FPBForward"
+        Me.FPBForward.Size = New System.Drawing.Size(130, 23)
+        Me.FPBForward.Text = "FPBForward"
+        '
+        'FPBRewind
+        '
+        Me.FPBRewind.Location = New System.Drawing.Point(416, 49)
+        Me.FPBRewind.Name = "FPBRewind"
+        Me.FPBRewind.Size = New System.Drawing.Size(130, 23)
+        Me.FPBRewind.Text = "FPBRewind"
+        '
+        'FPBForWAdv
+        '
+        Me.FPBForWAdv.Location = New System.Drawing.Point(552, 49)
+        Me.FPBForWAdv.Name = "FPBForWAdv"
+        Me.FPBForWAdv.Size = New System.Drawing.Size(130, 23)
+        Me.FPBForWAdv.Text = "FPBForWAdv"
+        '
+        'FPBReWAdv
+        '
+        Me.FPBReWAdv.Location = New System.Drawing.Point(8, 78)
+        Me.FPBReWAdv.Name = "FPBReWAdv"
+        Me.FPBReWAdv.Size = New System.Drawing.Size(130, 23)
+        Me.FPBReWAdv.Text = "FPBReWAdv"
+        '
+        'FPBAudio
+        '
+        Me.FPBAudio.Location = New System.Drawing.Point(144, 78)
+        Me.FPBAudio.Name = "FPBAudio"
+        Me.FPBAudio.Size = New System.Drawing.Size(130, 23)
+        Me.FPBAudio.Text = "FPBAudio"
+        '
+        'FPBSnap
+        '
+        Me.FPBSnap.Location = New System.Drawing.Point(280, 78)
+        Me.FPBSnap.Name = "FPBSnap"
+        Me.FPBSnap.Size = New System.Drawing.Size(130, 23)
+        Me.FPBSnap.Text = "FPBSnap"
+        '
+        'FPBThread
+        '
+        Me.FPBThread.Location = New System.Drawing.Point(416, 78)
+        Me.FPBThread.Name = "FPBThread"
+        Me.FPBThread.Size = New System.Drawing.Size(130, 23)
+        Me.FPBThread.Text = "FPBThread"
+        '
+        'FPBMState
+        '
+        Me.FPBMState.Location = New System.Drawing.Point(552, 78)
+        Me.FPBMState.Name = "FPBMState"
+        Me.FPBMState.Size = New System.Drawing.Size(130, 23)
+        Me.FPBMState.Text = "FPBMState"
+        '
+        'FPBAState
+        '
+        Me.FPBAState.Location = New System.Drawing.Point(8, 107)
+        Me.FPBAState.Name = "FPBAState"
+        Me.FPBAState.Size = New System.Drawing.Size(130, 23)
+        Me.FPBAState.Text = "FPBAState"
+        '
+        'FPBLState
+        '
+        Me.FPBLState.Location = New System.Drawing.Point(144, 107)
+        Me.FPBLState.Name = "FPBLState"
+        Me.FPBLState.Size = New System.Drawing.Size(130, 23)
+        Me.FPBLState.Text = "FPBLState"
+        '
+        'FPBVideoTime
+        '
+        Me.FPBVideoTime.Location = New System.Drawing.Point(280, 107)
+        Me.FPBVideoTime.Name = "FPBVideoTime"
+        Me.FPBVideoTime.Size = New System.Drawing.Size(130, 23)
+        Me.FPBVideoTime.Text = "FPBVideoTime"
+        '
+        'FPBVT
+        '
+        Me.FPBVT.Location = New System.Drawing.Point(416, 107)
+        Me.FPBVT.Name = "FPBVT"
+        Me.FPBVT.Size = New System.Drawing.Size(130, 23)
+        Me.FPBVT.Text = "FPBVT"
+        '
+        'frame1
+        '
+        Me.frame1.Location = New System.Drawing.Point(552, 107)
+        Me.frame1.Name = "frame1"
+        Me.frame1.Size = New System.Drawing.Size(130, 23)
+        Me.frame1.Text = "frame1"
+        '
+        'frame2
+        '
+        Me.frame2.Location = New System.Drawing.Point(8, 136)
+        Me.frame2.Name = "frame2"
+        Me.frame2.Size = New System.Drawing.Size(130, 23)
+        Me.frame2.Text = "frame2"
+        '
+        'ftime1
+        '
+        Me.ftime1.Location = New System.Drawing.Point(144, 136)
+        Me.ftime1.Name = "ftime1"
+        Me.ftime1.Size = New System.Drawing.Size(130, 23)
+        Me.ftime1.Text = "ftime1"
+        '
+        'ftime2
+        '
+        Me.ftime2.Location = New System.Drawing.Point(280, 136)
+        Me.ftime2.Name = "ftime2"
+        Me.ftime2.Size = New System.Drawing.Size(130, 23)
+        Me.ftime2.Text = "ftime2"
+        '
+        'TrackBar2
+        '
+        Me.TrackBar2.Location = New System.Drawing.Point(8, 165)
+        Me.TrackBar2.Name = "TrackBar2"
+        Me.TrackBar2.Size = New System.Drawing.Size(674, 45)
+        '
+        'Form1
+        '
+        Me.ClientSize = New System.Drawing.Size(1416, 1020)
+        Me.Controls.Add(Me.UserName)
+        Me.Controls.Add(Me.UserText)
+        Me.Controls.Add(Me.PassWord)
+        Me.Controls.Add(Me.PassText)
+        Me.Controls.Add(Me.IP)
+        Me.Controls.Add(Me.IPText)
+        Me.Controls.Add(Me.Port)
+        Me.Controls.Add(Me.PortText)
+        Me.Controls.Add(Me.SelectIP)
+        Me.Controls.Add(Me.ComboIP)
+        Me.Controls.Add(Me.SelectChannel)
+        Me.Controls.Add(Me.ComboCh)
+        Me.Controls.Add(Me.BandWidth)
+        Me.Controls.Add(Me.ComboBW)
+        Me.Controls.Add(Me.Connect)
+        Me.Controls.Add(Me.DisConnect)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.GB)
+        Me.Controls.Add(Me.GBLive)
+        Me.Controls.Add(Me.PTZGB)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.GBNONSHOW)
+        Me.Controls.Add(Me.GBRecord)
+        Me.Controls.Add(Me.GBVStream)
+        Me.Controls.Add(Me.GBEvent)
+        Me.Controls.Add(Me.GBArchive)
+        Me.Controls.Add(Me.PBGB)
+        Me.Controls.Add(Me.GBFileProcess)
+        Me.Name = "Form1"
+        Me.Text = "Form1"
+        Me.ResumeLayout(False)
+    End Sub
+
     ''' <summary>
     ''' WithEvents lets handlers bind through Handles clauses, and assigning a new control to one of
     ''' these fields moves those handlers to it.

@@ -31,6 +31,12 @@ namespace VideoViewer {
     [System.Runtime.InteropServices.ComSourceInterfacesAttribute("VideoViewer._IViewerControlEvents\0\0")]
     public class CViewerControlClass : CViewerControl, IViewerControl, _IViewerControlEvents_Event {
         
+        [System.Runtime.InteropServices.DispIdAttribute(-515)]
+        public virtual extern int HWND {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            get;
+        }
+
         /// <summary>
         /// Each DispId matches the slot of the same-named member in IViewerControl. Both
         /// declarations must keep the same ids and signatures.
@@ -102,6 +108,12 @@ namespace VideoViewer {
     [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4160)))]
     public interface IViewerControl {
         
+        [System.Runtime.InteropServices.DispIdAttribute(-515)]
+        int HWND {
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            get;
+        }
+
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(1)]
         void DisplayMode([System.Runtime.InteropServices.In()] byte mode);
@@ -144,5 +156,22 @@ namespace VideoViewer {
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(9)]
         void GetImage([System.Runtime.InteropServices.In()] int Ch, [System.Runtime.InteropServices.In()] ref byte ImageBuf);
+    }
+    
+    [System.Runtime.InteropServices.GuidAttribute("B68845A0-BF75-447E-884B-452D3AEC9C25")]
+    [System.Runtime.InteropServices.CoClassAttribute(typeof(CViewerControlClass))]
+    [System.Runtime.InteropServices.ComImportAttribute()]
+    public interface CViewerControl : IViewerControl, _IViewerControlEvents_Event {
+    }
+    
+    [System.Runtime.InteropServices.GuidAttribute("451381F2-028E-4713-A8BB-8003B349F235")]
+    [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+    [System.Runtime.InteropServices.ComImportAttribute()]
+    public interface _IViewerControlEvents {
+    }
+    
+    [System.Runtime.InteropServices.ComEventInterfaceAttribute(typeof(_IViewerControlEvents), typeof(_IViewerControlEvents_EventProvider))]
+    [System.Runtime.InteropServices.ComVisibleAttribute(false)]
+    public interface _IViewerControlEvents_Event {
     }
 }
