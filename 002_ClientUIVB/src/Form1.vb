@@ -1668,7 +1668,7 @@ Partial Public Class Form1
     ''' SECURITY_ATTRIBUTES the call reads.
     ''' </summary>
     Public sa As SECURITY_ATTRIBUTES
-    Public PBMutex As Long
+    Public PBMutex As IntPtr
     Public IsTalk As Integer
     Public DisConIdx As ArrayList
     Public LocalFilelist As ArrayList
@@ -1902,28 +1902,28 @@ Partial Public Class Form1
 
     '*********************************************************************图片渲染用到的库函数****************************************************************************
     <DllImport("gdi32", EntryPoint:="BitBlt")>
-    Public Shared Function BitBlt(ByVal hdcdest As Long, ByVal xdest As Long, ByVal ydest As Long, ByVal nwidth As Long, ByVal nheight As Long, ByVal hdcsrc As Long, ByVal xsrc As Long, ByVal ysrc As Long, ByVal dwrop As Long) As Long
+    Public Shared Function BitBlt(ByVal hdcdest As IntPtr, ByVal xdest As Integer, ByVal ydest As Integer, ByVal nwidth As Integer, ByVal nheight As Integer, ByVal hdcsrc As IntPtr, ByVal xsrc As Integer, ByVal ysrc As Integer, ByVal dwrop As Integer) As Integer
     End Function
     <DllImport("gdi32", EntryPoint:="CreateBitmap")>
-    Public Shared Function CreateBitmap(ByVal nwidth As Long, ByVal nheight As Long, ByVal nplanes As Long, ByVal nbitcount As Long, ByVal lpbits As Long) As Long
+    Public Shared Function CreateBitmap(ByVal nwidth As Integer, ByVal nheight As Integer, ByVal nplanes As Integer, ByVal nbitcount As Integer, ByVal lpbits As IntPtr) As IntPtr
     End Function
     <DllImport("gdi32", EntryPoint:="SetBkColor")>
-    Public Shared Function SetBkColor(ByVal hdc As Long, ByVal crcolor As Long) As Long
+    Public Shared Function SetBkColor(ByVal hdc As IntPtr, ByVal crcolor As Integer) As Integer
     End Function
     <DllImport("gdi32", EntryPoint:="SelectObject")>
-    Public Shared Function SelectObject(ByVal hdc As Long, ByVal hobject As Long) As Long
+    Public Shared Function SelectObject(ByVal hdc As IntPtr, ByVal hobject As IntPtr) As IntPtr
     End Function
     <DllImport("gdi32", EntryPoint:="CreateCompatibleBitmap")>
-    Public Shared Function CreateCompatibleBitmap(ByVal hdc As Long, ByVal nwidth As Long, ByVal nheight As Long) As Long
+    Public Shared Function CreateCompatibleBitmap(ByVal hdc As IntPtr, ByVal nwidth As Integer, ByVal nheight As Integer) As IntPtr
     End Function
     <DllImport("gdi32", EntryPoint:="CreateCompatibleDC")>
-    Public Shared Function CreateCompatibleDC(ByVal hdc As Long) As Long
+    Public Shared Function CreateCompatibleDC(ByVal hdc As IntPtr) As IntPtr
     End Function
     <DllImport("gdi32", EntryPoint:="DeleteDC")>
-    Public Shared Function DeleteDC(ByVal hdc As Long) As Long
+    Public Shared Function DeleteDC(ByVal hdc As IntPtr) As Integer
     End Function
     <DllImport("gdi32", EntryPoint:="DeleteObject")>
-    Public Shared Function DeleteObject(ByVal hobject As Long) As Long
+    Public Shared Function DeleteObject(ByVal hobject As IntPtr) As Integer
     End Function
     ''' <summary>
     ''' A member of the class hides a name from Imports, so an unqualified Sleep in this class calls
@@ -1931,7 +1931,7 @@ Partial Public Class Form1
     ''' that stops painting and input for the whole wait.
     ''' </summary>
     <DllImport("kernel32", EntryPoint:="Sleep")>
-    Public Shared Sub Sleep(ByVal dwMilliseconds As Long)
+    Public Shared Sub Sleep(ByVal dwMilliseconds As Integer)
     End Sub
 
     ''' <summary>
@@ -1940,14 +1940,14 @@ Partial Public Class Form1
     ''' same session.
     ''' </summary>
     <DllImport("kernel32", EntryPoint:="CreateMutex")>
-    Public Shared Function CreateMutex(ByRef lpMutexAttributes As SECURITY_ATTRIBUTES, ByVal bInitialOwner As Integer, ByVal lpName As String) As Long
+    Public Shared Function CreateMutex(ByRef lpMutexAttributes As SECURITY_ATTRIBUTES, ByVal bInitialOwner As Integer, ByVal lpName As String) As IntPtr
     End Function
     ''' <summary>
     ''' Closing the handle does not release ownership; release first, then close, once no thread
     ''' will wait on it again.
     ''' </summary>
     <DllImport("kernel32", EntryPoint:="CloseHandle")>
-    Public Shared Function CloseHandle(ByVal hObject As Long) As Long
+    Public Shared Function CloseHandle(ByVal hObject As IntPtr) As Integer
     End Function
     ''' <summary>
     ''' A mutex acquired here is owned by the calling thread. A return of 0 means it was acquired,
@@ -1955,14 +1955,14 @@ Partial Public Class Form1
     ''' it anyway.
     ''' </summary>
     <DllImport("kernel32", EntryPoint:="WaitForSingleObject")>
-    Public Shared Function WaitForSingleObject(ByVal hHandle As Long, ByVal dwMilliseconds As Long) As Long
+    Public Shared Function WaitForSingleObject(ByVal hHandle As IntPtr, ByVal dwMilliseconds As Integer) As Integer
     End Function
     ''' <summary>
     ''' Only the thread that owns the mutex can release it; on any other thread the call returns
     ''' False and the mutex stays held. Each successful wait needs one release.
     ''' </summary>
     <DllImport("kernel32", EntryPoint:="ReleaseMutex")>
-    Public Shared Function ReleaseMutex(ByVal hHandle As Long) As Boolean
+    Public Shared Function ReleaseMutex(ByVal hHandle As IntPtr) As Boolean
     End Function
 
 End Class
