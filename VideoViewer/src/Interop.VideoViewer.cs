@@ -25,7 +25,7 @@ namespace VideoViewer {
     /// member is an extern InternalCall routed through COM, so there are no managed bodies.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.GuidAttribute("5FFDFC21-AE40-4C7C-955C-415A1ACE01C8")]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.ComSourceInterfacesAttribute("VideoViewer._IViewerControlEvents\0\0")]
@@ -100,12 +100,12 @@ namespace VideoViewer {
     }
     
     /// <summary>
-    /// Flag value 4160 combines dual and dispatchable, so calls can bind through either the vtable
+    /// The interface is dual and dispatchable, so calls can bind through either the vtable
     /// or IDispatch. Method order here sets the vtable layout and must not be rearranged.
     /// </summary>
     [System.Runtime.InteropServices.GuidAttribute("B68845A0-BF75-447E-884B-452D3AEC9C25")]
     [System.Runtime.InteropServices.ComImportAttribute()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDual | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     public interface IViewerControl {
         
         [System.Runtime.InteropServices.DispIdAttribute(-515)]

@@ -18,11 +18,9 @@ namespace VideoViewer {
         private System.Runtime.InteropServices.ComTypes.IConnectionPoint m_ConnectionPoint;
         
         private void Init() {
-            System.Runtime.InteropServices.ComTypes.IConnectionPoint tmp = default(System.Runtime.InteropServices.ComTypes.IConnectionPoint);
             // Interface ID of the event interface whose connection point is requested.
             System.Guid _IID2 = new System.Guid(new byte[] {242, 129, 19, 69, 142, 2, 19, 71, 168, 187, 128, 3, 179, 73, 242, 53});
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref _IID2, out tmp);
-            this.m_ConnectionPoint = ((System.Runtime.InteropServices.ComTypes.IConnectionPoint)(tmp));
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref _IID2, out this.m_ConnectionPoint);
             // Created only after the lookup succeeds, so the list stays null if
             // FindConnectionPoint throws.
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
